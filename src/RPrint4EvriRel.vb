@@ -1,0 +1,7 @@
+Public Class RPrint4EvriRel
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class
