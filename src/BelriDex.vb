@@ -79,7 +79,7 @@ Public Class BelriDex
                 xdBillDtl = New Xml.XmlDocument
                 xdBillDtl.LoadXml(xldstr)
             Else
-                Throw New ApplicationException(xstrHeader & " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(xldstr & " - ssp_BillCopyDetail4Print")
             End If
 
             xldcnt = 3
@@ -90,7 +90,7 @@ Public Class BelriDex
                     xdStr = New Xml.XmlDocument
                     xdStr.LoadXml(xstrCust)
                 Else
-                    Throw New ApplicationException(xstrHeader & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(xstrCust & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
 
@@ -106,7 +106,7 @@ Public Class BelriDex
                     xdCust = New Xml.XmlDocument
                     xdCust.LoadXml(xstrCust)
                 Else
-                    Throw New ApplicationException(xstrHeader & " - ssp_GetCustomerDetails4PrintOut")
+                    Throw New ApplicationException(xstrCust & " - ssp_GetCustomerDetails4PrintOut")
                 End If
 
                 xnCustomer = xdCust.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
