@@ -83,7 +83,8 @@ Public Class BelriDex
             End If
 
             xldcnt = 3
-            ' Store details are fetched only for a non-zero store code.
+            ' Store details are fetched only for a non-zero store code; store code 0 prints blank
+            ' store fields.
             If Me.StoreCode <> 0 Then
                 xstrCust = CType(BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(Me.StoreCode)), String)
                 If xstrCust.Contains("<StoreDetails>") Then
@@ -92,6 +93,9 @@ Public Class BelriDex
                 Else
                     Throw New ApplicationException(xstrCust & " - ssp_GetStoreDetails4PrintOut")
                 End If
+            Else
+                xdStr = New Xml.XmlDocument
+                xdStr.LoadXml("<StoreDetails><Store StoreBrandName='' Address1='' Address2='' Address3='' CityName='' Pincode='' LandLine='' Fax='' Email='' TINNumber='' CSTNumber=''/></StoreDetails>")
             End If
 
             xldcnt = 4
@@ -202,7 +206,7 @@ Public Class BelriDex
             xrpt.lblDelAdd3.Text = xnCustomer.Attributes("DAAddress3").Value
 
             xldcnt = 12
-            If xnCustomer.Attributes("DACity").Value <> "" And xnCustomer.Attributes("DAPinCode").Value <> "" Then
+            If xnCustomer.Attributes("DACityName").Value <> "" And xnCustomer.Attributes("DAPinCode").Value <> "" Then
                 sb.Append(xnCustomer.Attributes("DACityName").Value & " - " & xnCustomer.Attributes("DAPinCode").Value)
             Else
                 sb.Append(xnCustomer.Attributes("DACityName").Value)
