@@ -31,10 +31,8 @@ Public Class BelriDex
     ''' Returns the filled report as an Object. Any failure is rethrown as an ApplicationException.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
-        Dim xd As New Xml.XmlDocument
-        Dim daBillPrint As Data.Common.DbDataAdapter = Nothing
         Dim xnBill, xnStore, xnCustomer As Xml.XmlNode
-        Dim xmlstr, xldstr As String
+        Dim xldstr As String
         Dim xdCust As Xml.XmlDocument
         Dim xdStr As Xml.XmlDocument = Nothing
         Dim xstrCust As String
@@ -58,8 +56,6 @@ Public Class BelriDex
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
-
-            xmlstr = Me.Print_TransactionSeries & CType(Me.Print_TransactionNumber, String)
 
             xstrHeader = CType(BillPrintHelper.GetBillCopyHeader4Print(Me.Con, ParamTable, 2), String)
             xldstr = CType(BillPrintHelper.GetBillCopyDetail4Print(Me.Con, ParamTable, 2), String)
@@ -352,7 +348,6 @@ Public Class BelriDex
             If rdr IsNot Nothing Then rdr.Close()
             If Con IsNot Nothing Then Me.Con.Close()
             If Cmd IsNot Nothing Then Cmd.Dispose()
-            If daBillPrint IsNot Nothing Then daBillPrint.Dispose()
         End Try
     End Function
 
