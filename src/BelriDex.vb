@@ -57,8 +57,8 @@ Public Class BelriDex
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
 
-            xstrHeader = CType(BillPrintHelper.GetBillCopyHeader4Print(Me.Con, ParamTable, 2), String)
-            xldstr = CType(BillPrintHelper.GetBillCopyDetail4Print(Me.Con, ParamTable, 2), String)
+            xstrHeader = BillPrintHelper.GetBillCopyHeader4Print(Me.Con, ParamTable, 2)
+            xldstr = BillPrintHelper.GetBillCopyDetail4Print(Me.Con, ParamTable, 2)
 
 
             xldcnt = 2
@@ -82,7 +82,7 @@ Public Class BelriDex
             ' Store details are fetched only for a non-zero store code; store code 0 prints blank
             ' store fields.
             If Me.StoreCode <> 0 Then
-                xstrCust = CType(BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(Me.StoreCode)), String)
+                xstrCust = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(Me.StoreCode))
                 If xstrCust.Contains("<StoreDetails>") Then
                     xdStr = New Xml.XmlDocument
                     xdStr.LoadXml(xstrCust)
@@ -101,7 +101,7 @@ Public Class BelriDex
 
             ' Customer details are looked up only for a code other than empty or "0".
             If xintCustomerCode <> "" And xintCustomerCode <> "0" And xintCustomerCode IsNot Nothing Then
-                xstrCust = CType(BillPrintHelper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", xintCustomerCode), String)
+                xstrCust = BillPrintHelper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", xintCustomerCode)
                 If xstrCust.Contains("<CustomerDetails>") Then
                     xdCust = New Xml.XmlDocument
                     xdCust.LoadXml(xstrCust)
@@ -122,7 +122,7 @@ Public Class BelriDex
 
             xldcnt = 5
             xnCustomer = xdCust.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
-            Dim xtrSts As New IO.StringReader((xldstr))
+            Dim xtrSts As New IO.StringReader(xldstr)
             Dim xds As New DataSet("Product")
 
             ' ReadXml infers the tables from the detail XML. The code below relies on it holding a
@@ -211,7 +211,7 @@ Public Class BelriDex
             xrpt.lblDelAdd4.Text = sb.ToString
             sb = New Text.StringBuilder
             xldcnt = 13
-            xrpt.lblInvoiceNo.Text = Me.Print_TransactionSeries & CType(Me.Print_TransactionNumber, String)
+            xrpt.lblInvoiceNo.Text = Me.Print_TransactionSeries & Me.Print_TransactionNumber
             xrpt.lblInvDate.Text = xnBill.Attributes("BillDate").Value
             xrpt.lblPoNo.Text = ""
             xrpt.lblPoDate.Text = ""
@@ -304,10 +304,10 @@ Public Class BelriDex
                 ' any further rows are dropped.
                 While rdr.Read And taxCellCnt < 4
                     xldcnt = 9999
-                    CType((xrpt.tblTaxDetails.Rows(0).Cells(taxCellCnt)), DevExpress.XtraReports.UI.XRTableCell).Text = CStr(rdr("Description"))
+                    xrpt.tblTaxDetails.Rows(0).Cells(taxCellCnt).Text = CStr(rdr("Description"))
                     xldcnt = 5675
-                    CType((xrpt.tblTaxDetails.Rows(1).Cells(taxCellCnt)), DevExpress.XtraReports.UI.XRTableCell).Text = Format(rdr("GrossAmount"), "FIXED")
-                    CType((xrpt.tblTaxDetails.Rows(2).Cells(taxCellCnt)), DevExpress.XtraReports.UI.XRTableCell).Text = Format(rdr("TaxAmount"), "FIXED")
+                    xrpt.tblTaxDetails.Rows(1).Cells(taxCellCnt).Text = Format(rdr("GrossAmount"), "FIXED")
+                    xrpt.tblTaxDetails.Rows(2).Cells(taxCellCnt).Text = Format(rdr("TaxAmount"), "FIXED")
 
                     taxCellCnt = taxCellCnt + 1
                 End While
