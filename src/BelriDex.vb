@@ -32,22 +32,22 @@ Public Class BelriDex
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IBillPrint.CreatePrint
         Dim xnBill, xnStore, xnCustomer As Xml.XmlNode
-        Dim xldstr As String
+        Dim xstrBillDtl As String
         Dim xdCust As Xml.XmlDocument
-        Dim xdStr As Xml.XmlDocument = Nothing
-        Dim xstrCust As String
+        Dim xdStore As Xml.XmlDocument = Nothing
+        Dim xstrDetails As String
         Dim xdBill As Xml.XmlDocument
         Dim xstrHeader As String
-        Dim xldcnt As UShort
+        Dim stepMarker As UShort
         Dim xdBillDtl As Xml.XmlDocument
         Dim sb As Text.StringBuilder = Nothing
-        Dim amount As Double = 0.0
-        Dim tkwttAmt As Double = 0.0
+        Dim lineDiscounts As Double = 0.0
+        Dim grossAmount As Double = 0.0
         Try
             ParamTable = New Hashtable
             ' The step marker is raised before each stage and is added to the error message in the
             ' Catch. A failure report then shows the last stage reached.
-            xldcnt = 1
+            stepMarker = 1
             Con = Helper.GetConnection()
             If Con.State <> ConnectionState.Open Then Con.Open()
 
@@ -58,10 +58,10 @@ Public Class BelriDex
             ParamTable.Add("SCode", Print_StoreCode)
 
             xstrHeader = BillPrintHelper.GetBillCopyHeader4Print(Me.Con, ParamTable, 2)
-            xldstr = BillPrintHelper.GetBillCopyDetail4Print(Me.Con, ParamTable, 2)
+            xstrBillDtl = BillPrintHelper.GetBillCopyDetail4Print(Me.Con, ParamTable, 2)
 
 
-            xldcnt = 2
+            stepMarker = 2
             ' A reply without the BillInfo root is treated as error text from the procedure. It is
             ' thrown along with the procedure name.
             If xstrHeader.Contains("<BillInfo>") Then
@@ -71,42 +71,42 @@ Public Class BelriDex
                 Throw New ApplicationException(xstrHeader & " - ssp_BillCopyHeader4Print")
             End If
 
-            If xldstr.Contains("<BillInfo>") Then
+            If xstrBillDtl.Contains("<BillInfo>") Then
                 xdBillDtl = New Xml.XmlDocument
-                xdBillDtl.LoadXml(xldstr)
+                xdBillDtl.LoadXml(xstrBillDtl)
             Else
-                Throw New ApplicationException(xldstr & " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(xstrBillDtl & " - ssp_BillCopyDetail4Print")
             End If
 
-            xldcnt = 3
+            stepMarker = 3
             ' Store details are fetched only for a non-zero store code; store code 0 prints blank
             ' store fields.
             If Me.StoreCode <> 0 Then
-                xstrCust = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(Me.StoreCode))
-                If xstrCust.Contains("<StoreDetails>") Then
-                    xdStr = New Xml.XmlDocument
-                    xdStr.LoadXml(xstrCust)
+                xstrDetails = BillPrintHelper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", CStr(Me.StoreCode))
+                If xstrDetails.Contains("<StoreDetails>") Then
+                    xdStore = New Xml.XmlDocument
+                    xdStore.LoadXml(xstrDetails)
                 Else
-                    Throw New ApplicationException(xstrCust & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(xstrDetails & " - ssp_GetStoreDetails4PrintOut")
                 End If
             Else
-                xdStr = New Xml.XmlDocument
-                xdStr.LoadXml("<StoreDetails><Store StoreBrandName='' Address1='' Address2='' Address3='' CityName='' Pincode='' LandLine='' Fax='' Email='' TINNumber='' CSTNumber=''/></StoreDetails>")
+                xdStore = New Xml.XmlDocument
+                xdStore.LoadXml("<StoreDetails><Store StoreBrandName='' Address1='' Address2='' Address3='' CityName='' Pincode='' LandLine='' Fax='' Email='' TINNumber='' CSTNumber=''/></StoreDetails>")
             End If
 
-            xldcnt = 4
-            xnStore = xdStr.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            stepMarker = 4
+            xnStore = xdStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             xnBill = xdBill.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            Dim xintCustomerCode As String = xnBill.Attributes("CustomerCode").Value
+            Dim customerCode As String = xnBill.Attributes("CustomerCode").Value
 
             ' Customer details are looked up only for a code other than empty or "0".
-            If xintCustomerCode <> "" And xintCustomerCode <> "0" And xintCustomerCode IsNot Nothing Then
-                xstrCust = BillPrintHelper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", xintCustomerCode)
-                If xstrCust.Contains("<CustomerDetails>") Then
+            If customerCode <> "" And customerCode <> "0" And customerCode IsNot Nothing Then
+                xstrDetails = BillPrintHelper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", customerCode)
+                If xstrDetails.Contains("<CustomerDetails>") Then
                     xdCust = New Xml.XmlDocument
-                    xdCust.LoadXml(xstrCust)
+                    xdCust.LoadXml(xstrDetails)
                 Else
-                    Throw New ApplicationException(xstrCust & " - ssp_GetCustomerDetails4PrintOut")
+                    Throw New ApplicationException(xstrDetails & " - ssp_GetCustomerDetails4PrintOut")
                 End If
 
                 xnCustomer = xdCust.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
@@ -114,23 +114,23 @@ Public Class BelriDex
                 ' A customer node with every attribute read below, all empty. Reading a missing
                 ' attribute's Value would throw, so a bill with no customer prints blank customer
                 ' fields.
-                xstrCust = "<CustomerDetails><Customer CustomerNameCode='' CustomerCode='' CustomerName='' GenderName='' CustomerGroupName='' AlternateCode='' CAAddress1='' CAAddress2='' CAAddress3='' CAPinCode='' CAAreaName='' CACityName='' CAStateName='' CountryName='' CALandLine='' CAMobile='' CAFax='' CAEmail='' CARemarks='' DLNumber='' DLNumber2='' CSTNumber='' TINNumber='' BankName='' TransportName='' DocByName='' AgentName='' BAAddress1='' BAAddress2='' BAAddress3='' BAPinCode='' BACity='' BAMobile='' DAAddressOption='' DAAddress1='' DAAddress2='' DAAddress3='' DACity='' DAPinCode='' DALandLine='' DAMobile='' CreditDays='' PaymentTerms='' ClosingBalance='' CACity='' BACityName='' DACityName=''/></CustomerDetails>"
+                xstrDetails = "<CustomerDetails><Customer CustomerNameCode='' CustomerCode='' CustomerName='' GenderName='' CustomerGroupName='' AlternateCode='' CAAddress1='' CAAddress2='' CAAddress3='' CAPinCode='' CAAreaName='' CACityName='' CAStateName='' CountryName='' CALandLine='' CAMobile='' CAFax='' CAEmail='' CARemarks='' DLNumber='' DLNumber2='' CSTNumber='' TINNumber='' BankName='' TransportName='' DocByName='' AgentName='' BAAddress1='' BAAddress2='' BAAddress3='' BAPinCode='' BACity='' BAMobile='' DAAddressOption='' DAAddress1='' DAAddress2='' DAAddress3='' DACity='' DAPinCode='' DALandLine='' DAMobile='' CreditDays='' PaymentTerms='' ClosingBalance='' CACity='' BACityName='' DACityName=''/></CustomerDetails>"
                 xdCust = New Xml.XmlDocument
-                xdCust.LoadXml(xstrCust)
+                xdCust.LoadXml(xstrDetails)
             End If
 
 
-            xldcnt = 5
+            stepMarker = 5
             xnCustomer = xdCust.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
-            Dim xtrSts As New IO.StringReader(xldstr)
+            Dim billDtlReader As New IO.StringReader(xstrBillDtl)
             Dim xds As New DataSet("Product")
 
             ' ReadXml infers the tables from the detail XML. The code below relies on it holding a
             ' table named "Product".
-            xds.ReadXml(xtrSts)
+            xds.ReadXml(billDtlReader)
 
             Dim xrpt As New RPrint4EvriRel
-            xldcnt = 6
+            stepMarker = 6
             ' The logo path is built per client, as /shopaid/logo/<client name>/BillLogo.jpg.
             xrpt.pbxClientLogo.ImageUrl = "/shopaid/logo/" & Setup.GetClientName(Me.Con) & "/BillLogo.jpg"
 
@@ -140,7 +140,7 @@ Public Class BelriDex
             xrpt.lblStrFax.Text = xnStore.Attributes("Fax").Value
             xrpt.lblstrEmail.Text = xnStore.Attributes("Email").Value
             xrpt.lblStrBrandName.Text = xnStore.Attributes("StoreBrandName").Value
-            xldcnt = 7
+            stepMarker = 7
             sb = New Text.StringBuilder
             ' Each non-empty part is followed by a comma, so "12 Main St" with an empty Address2
             ' gives "12 Main St,".
@@ -154,7 +154,7 @@ Public Class BelriDex
             xrpt.lblStrAdd1.Text = sb.ToString
 
             sb = New Text.StringBuilder
-            xldcnt = 8
+            stepMarker = 8
             If xnStore.Attributes("Address3").Value <> "" Then
                 sb.Append(xnStore.Attributes("Address3").Value & ",")
             End If
@@ -166,7 +166,7 @@ Public Class BelriDex
             Else
                 sb.Append(xnStore.Attributes("CityName").Value)
             End If
-            xldcnt = 9
+            stepMarker = 9
             xrpt.lblStrAdd2.Text = sb.ToString
 
 
@@ -177,7 +177,7 @@ Public Class BelriDex
             If xnCustomer.Attributes("CAAddress2").Value <> "" Then
                 sb.Append(xnCustomer.Attributes("CAAddress2").Value & ",")
             End If
-            xldcnt = 10
+            stepMarker = 10
             xrpt.lblCusAdd1.Text = sb.ToString
 
             sb = New Text.StringBuilder
@@ -191,7 +191,7 @@ Public Class BelriDex
             xrpt.lblCusAdd3.Text = sb.ToString
             sb = New Text.StringBuilder
 
-            xldcnt = 11
+            stepMarker = 11
             xrpt.lblCusName.Text = xnCustomer.Attributes("CustomerName").Value
             xrpt.lblCusAdd2.Text = xnCustomer.Attributes("CAAddress3").Value
             xrpt.cellCusCSTNo.Text = xnCustomer.Attributes("CSTNumber").Value
@@ -201,7 +201,7 @@ Public Class BelriDex
             xrpt.lblDelAdd2.Text = xnCustomer.Attributes("DAAddress2").Value
             xrpt.lblDelAdd3.Text = xnCustomer.Attributes("DAAddress3").Value
 
-            xldcnt = 12
+            stepMarker = 12
             If xnCustomer.Attributes("DACityName").Value <> "" And xnCustomer.Attributes("DAPinCode").Value <> "" Then
                 sb.Append(xnCustomer.Attributes("DACityName").Value & " - " & xnCustomer.Attributes("DAPinCode").Value)
             Else
@@ -210,7 +210,7 @@ Public Class BelriDex
 
             xrpt.lblDelAdd4.Text = sb.ToString
             sb = New Text.StringBuilder
-            xldcnt = 13
+            stepMarker = 13
             xrpt.lblInvoiceNo.Text = Me.Print_TransactionSeries & Me.Print_TransactionNumber
             xrpt.lblInvDate.Text = xnBill.Attributes("BillDate").Value
             xrpt.lblPoNo.Text = ""
@@ -223,28 +223,28 @@ Public Class BelriDex
             ' to Double throws, so the blank rows must not be added first. Every real row needs a
             ' PdiscountAmt and a GrossWithoutBDiscount value.
             For Each xrDr As DataRow In xds.Tables("Product").Rows
-                amount += CType(xrDr("PdiscountAmt"), Double)
+                lineDiscounts += CType(xrDr("PdiscountAmt"), Double)
             Next
 
             For Each xrDr As DataRow In xds.Tables("Product").Rows
-                tkwttAmt += CType(xrDr("GrossWithoutBDiscount"), Double)
+                grossAmount += CType(xrDr("GrossWithoutBDiscount"), Double)
             Next
 
-            xldcnt = 14
+            stepMarker = 14
             xrpt.lblAmtInWords.Text = Helper.AmountInWords(xnBill.Attributes("BillAmount").Value)
             ' Val reads the leading number, and "FIXED" prints two decimals, so 1234.5 shows as
             ' 1234.50.
             xrpt.lblTottAmt.Text = Format(Val(xnBill.Attributes("BillAmount").Value), "FIXED")
-            xrpt.cellInvVal.Text = Format(tkwttAmt, "FIXED")
+            xrpt.cellInvVal.Text = Format(grossAmount, "FIXED")
             ' The shown discount is the bill-level discount minus the line discounts. For example,
             ' DiscountAmount 150 with line discounts summing to 100 prints 50.00.
-            xrpt.cellTotDisc.Text = Format((Val(xnBill.Attributes("DiscountAmount").Value) - amount), "FIXED")
+            xrpt.cellTotDisc.Text = Format((Val(xnBill.Attributes("DiscountAmount").Value) - lineDiscounts), "FIXED")
             xrpt.lblFootStrName.Text = "For " & xnStore.Attributes("StoreBrandName").Value
             xrpt.lblQty.Text = xnBill.Attributes("TotalQuantity").Value
             xrpt.cellVatCst.Text = Format(xnBill.Attributes("TotalVAT").Value, "FIXED")
             xrpt.cellROD.Text = xnBill.Attributes("ROD").Value
 
-            xldcnt = 15
+            stepMarker = 15
             ' This loop must also run before the padding. CType of DBNull to String throws on the
             ' blank rows. Only the first 15 characters are kept, and shorter codes are unchanged.
             For Each xrDr As DataRow In xds.Tables("Product").Rows
@@ -274,26 +274,26 @@ Public Class BelriDex
             xrpt.cellQty.DataBindings.Add("Text", xds, "Product.Quantity")
             xrpt.cellDesc.DataBindings.Add("Text", xds, "Product.ProductName")
 
-            xldcnt = 16
+            stepMarker = 16
             xrpt.cellMRP.DataBindings.Add("Text", xds, "Product.MRP")
 
-            xldcnt = 17
+            stepMarker = 17
             xrpt.cellAmt.DataBindings.Add("Text", xds, "Product.GrossWithoutBDiscount")
 
 
             'For tax details
-            xldcnt = 18
+            stepMarker = 18
             Cmd = Helper.GetCommand()
             Cmd.Connection = Me.Con
             Cmd.CommandType = CommandType.StoredProcedure
             Cmd.CommandText = "ssp_GetTaxBreakup4WSBillPrint"
-            xldcnt = 19
+            stepMarker = 19
             ' Hashtable gives no key order, so the procedure's parameters must match the keys by
             ' name.
             For Each key In ParamTable.Keys
                 Cmd.Parameters.Add(Factory.CreateParameter(Me.Con, CType(key, String), ParamTable(key)))
             Next
-            xldcnt = 20
+            stepMarker = 20
             rdr = Cmd.ExecuteReader
             Dim taxCellCnt As Integer = 1
 
@@ -303,9 +303,9 @@ Public Class BelriDex
                 ' does not short-circuit, so Read is still called when the count reaches 4, and
                 ' any further rows are dropped.
                 While rdr.Read And taxCellCnt < 4
-                    xldcnt = 9999
+                    stepMarker = 9999
                     xrpt.tblTaxDetails.Rows(0).Cells(taxCellCnt).Text = CStr(rdr("Description"))
-                    xldcnt = 5675
+                    stepMarker = 5675
                     xrpt.tblTaxDetails.Rows(1).Cells(taxCellCnt).Text = Format(rdr("GrossAmount"), "FIXED")
                     xrpt.tblTaxDetails.Rows(2).Cells(taxCellCnt).Text = Format(rdr("TaxAmount"), "FIXED")
 
@@ -313,35 +313,35 @@ Public Class BelriDex
                 End While
 
             End If
-            xldcnt = 21
+            stepMarker = 21
 
             ' The reader must be closed before the same connection runs the payment-mode query. A
             ' connection cannot start a new command while a reader is open on it.
             rdr.Close()
 
-            xldcnt = 22
+            stepMarker = 22
             Cmd = Me.Con.CreateCommand
             ' The parameters below are added in a different order from the placeholders, so they
             ' must bind by name.
             Cmd.CommandText = "SELECT dbo.GetBillPaymentMode(@BillDate,@BillSeries,@BillNumber,@StoreCode)"
-            xldcnt = 23
+            stepMarker = 23
             Cmd.Parameters.Add(Factory.CreateParameter(Me.Con, "BillDate", Print_TransactionDate))
             Cmd.Parameters.Add(Factory.CreateParameter(Me.Con, "BillSeries", Me.Print_TransactionSeries))
             Cmd.Parameters.Add(Factory.CreateParameter(Me.Con, "StoreCode", Me.Print_StoreCode))
             Cmd.Parameters.Add(Factory.CreateParameter(Me.Con, "BillNumber", Me.Print_TransactionNumber))
             Dim paymentMode As String
-            xldcnt = 24
+            stepMarker = 24
             paymentMode = Cmd.ExecuteScalar.ToString
             ' A list such as "Cash,Card" is shown as "Cash/Card".
             paymentMode = paymentMode.Replace(",", "/")
-            xldcnt = 25
+            stepMarker = 25
             xrpt.lblPaymentMode.Text = paymentMode
 
 
             Return xrpt
         Catch ex As Exception
             ' The message carries the step marker, so the failing stage is shown to the caller.
-            Throw New ApplicationException(ex.Message & " ErrChk : " & xldcnt)
+            Throw New ApplicationException(ex.Message & " ErrChk : " & stepMarker)
         Finally
             ' This runs after the Return as well. The report reads only from the in-memory
             ' DataSet, so closing the connection here does not empty it.
