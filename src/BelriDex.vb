@@ -238,7 +238,7 @@ Public Class BelriDex
             xrpt.cellInvVal.Text = Format(grossAmount, "FIXED")
             ' The shown discount is the bill-level discount minus the line discounts. For example,
             ' DiscountAmount 150 with line discounts summing to 100 prints 50.00.
-            xrpt.cellTotDisc.Text = Format((Val(xnBill.Attributes("DiscountAmount").Value) - lineDiscounts), "FIXED")
+            xrpt.cellTotDisc.Text = Format(Val(xnBill.Attributes("DiscountAmount").Value) - lineDiscounts, "FIXED")
             xrpt.lblFootStrName.Text = "For " & xnStore.Attributes("StoreBrandName").Value
             xrpt.lblQty.Text = xnBill.Attributes("TotalQuantity").Value
             xrpt.cellVatCst.Text = Format(xnBill.Attributes("TotalVAT").Value, "FIXED")
@@ -249,7 +249,7 @@ Public Class BelriDex
             ' blank rows. Only the first 15 characters are kept, and shorter codes are unchanged.
             For Each xrDr As DataRow In xds.Tables("Product").Rows
                 xrDr.BeginEdit()
-                xrDr("AlternateProductCodes") = Left(CType(xrDr("AlternateProductCodes"), System.String), 15)
+                xrDr("AlternateProductCodes") = Left(CType(xrDr("AlternateProductCodes"), String), 15)
                 xrDr.EndEdit()
                 xrDr.AcceptChanges()
             Next
